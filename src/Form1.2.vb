@@ -30,13 +30,14 @@ Partial Public Class Form1
         ComboBox1.Items.Add("New")
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         drawflag1 = 1
         PictureBox1.Image = Nothing
         PictureBox1.BackColor = System.Drawing.Color.Empty
         PictureBox1.Invalidate()
         ' An upper bound of N gives N + 1 cells per side. The loops fill 0 to N − 1.
         ReDim mFractal(TrackBar1.Value, TrackBar1.Value) : drawflag = False
+        ReDim rr(TrackBar1.Value, TrackBar1.Value)
         iterationlimit = TrackBar4.Value
         ' These are read before the swap below rewrites TextBox3 and TextBox4, so this render uses
         ' the previous constants.
@@ -136,7 +137,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub CloseToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloseToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem1.Click
         frmMain.cmdCloseMidi.PerformClick()
         Me.Close()
     End Sub
@@ -232,7 +233,7 @@ Partial Public Class Form1
 
     End Function
 
-    Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar1.Scroll
         ' The resolution snaps to a multiple of 256. CInt rounds halves to even, so 700 gives 768
         ' and 640 gives 512.
         TrackBar1.Value = 256 * CInt(TrackBar1.Value / 256)
@@ -240,18 +241,18 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub TrackBar2_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TrackBar2_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar9.Scroll
         ' The label shows only the exponent. The value actually used is 6 less (see
         ' Button1_Click).
         Label9.Text = "Bailout = 10^" & TrackBar9.Value
     End Sub
 
-    Private Sub TrackBar4_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TrackBar4_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar4.Scroll
         Label5.Text = TrackBar4.Value & " Iterations"
     End Sub
 
     Private Sub PictureBox1_MouseDown(ByVal sender As Object, _
-    ByVal e As System.Windows.Forms.MouseEventArgs)
+    ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left Then
             x = e.X : y = e.Y : End If
         aa = Xmin : bb = xmax : cc = Ymin : dd = ymax : bbbb = e.Y : aaa = Xmin : bbb = xmax : ccc = Ymin : ddd = ymax
@@ -261,7 +262,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PictureBox1_MouseMove(ByVal sender As Object, _
-    ByVal e As System.Windows.Forms.MouseEventArgs)
+    ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left And CheckBox4.Checked Then
             Rct.X = Math.Min(x, e.X) : Rct.Y = Math.Min(y, e.Y) : Rct.Height = Math.Abs(e.Y - y) : Rct.Width = Math.Abs(e.X - x)
             PictureBox1.Refresh()
@@ -276,7 +277,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PictureBox1_MouseUp(ByVal sender As Object, _
-    ByVal e As System.Windows.Forms.MouseEventArgs)
+    ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseUp
 
         minx1 = Txtxmin1.Text : maxx1 = txtxmax1.Text
         miny1 = txtymin1.Text : maxy1 = txtymax1.Text
@@ -294,7 +295,7 @@ Partial Public Class Form1
         If CheckBox100.Checked Then Fractalseq.Show() : Fractalseq.Button27.PerformClick()
     End Sub
 
-    Private Sub PictureBox1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub PictureBox1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox1.Paint
         e.Graphics.DrawRectangle(Pens.Red, Rct)
     End Sub
 
@@ -306,7 +307,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub RGBToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RGBToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RGBToolStripMenuItem.Click
         ' Hidden panels are parked far to the right, and the chosen panel is moved to (12, 280).
         Preview.Show() : Preview.GroupBox1.Visible = True : Preview.GroupBox1.Location = New Point(12, 280)
         Preview.GroupBox7.Visible = False : Preview.GroupBox7.Location = New Point(1152, 280)
@@ -320,7 +321,7 @@ Partial Public Class Form1
         Preview.BringToFront()
     End Sub
 
-    Private Sub TopographicToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TopographicToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TopographicToolStripMenuItem.Click
         Preview.Show() : Preview.GroupBox3.Visible = True : Preview.GroupBox3.Location = New Point(12, 280)
         Preview.GroupBox7.Visible = False : Preview.GroupBox7.Location = New Point(1152, 280)
         Preview.GroupBox1.Visible = False : Preview.GroupBox1.Location = New Point(1383, 181)
@@ -347,7 +348,7 @@ Partial Public Class Form1
         Preview.BringToFront()
     End Sub
 
-    Private Sub CheckBox40_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox40_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox40.CheckedChanged
 
         ' The range sentinels are reset, and the TIA window stays visible only while analysis is
         ' on.
@@ -355,7 +356,7 @@ Partial Public Class Form1
         If CheckBox40.Checked = True Then lovalue = 2.0E+20 : hivalue = -2.0E+20 : TIA.Visible = True
     End Sub
 
-    Private Sub TransferFunctionsToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TransferFunctionsToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TransferFunctionsToolStripMenuItem.Click
         Preview.Show() : Preview.GroupBox3.Visible = False : Preview.GroupBox3.Location = New Point(2383, 181)
         Preview.GroupBox1.Visible = False : Preview.GroupBox1.Location = New Point(1383, 181)
         Preview.Groupbox2.Visible = False : Preview.Groupbox2.Location = New Point(4383, 280)
@@ -370,7 +371,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub RankOrderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RankOrderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RankOrderToolStripMenuItem.Click
         Preview.Show() : Preview.GroupBox3.Visible = False : Preview.GroupBox3.Location = New Point(2383, 181)
         Preview.GroupBox1.Visible = False : Preview.GroupBox1.Location = New Point(1383, 181)
         Preview.Groupbox2.Visible = False : Preview.Groupbox2.Location = New Point(4383, 280)

@@ -8,7 +8,7 @@ Imports System.Windows.Forms.DataVisualization.Charting
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
 
         Dim zoomsequences As Integer
         Dim savefile1 As New SaveFileDialog
@@ -138,7 +138,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs)
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
 
         Dim s1 As Double = CDbl(Txtxmin1.Text)
         Dim s2 As Double = CDbl(txtxmax1.Text)
@@ -155,7 +155,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button6_Click(sender As Object, e As EventArgs)
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
 
         Dim s1 As Double = CDbl(Txtxmin1.Text)
         Dim s2 As Double = CDbl(txtxmax1.Text)
@@ -171,7 +171,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
 
 
         If (Me.ComboBox1.Text = "Start Up") Then
@@ -249,7 +249,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub CheckBox3_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckBox3_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox3.CheckedChanged
 
         If Me.CheckBox3.Checked = True Then
 
@@ -267,7 +267,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
 
         Me.Label16.Text = "Magnification = 1"
         Txtxmin1.Text = CStr(-1.75)
@@ -281,7 +281,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
 
 
         Txtxmin1.Text = CStr(minx1)
@@ -292,7 +292,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub FileToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub FileToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FileToolStripMenuItem.Click
 
         Dim openfile1 As New OpenFileDialog
 
@@ -349,7 +349,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub SaveBmpToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SaveBmpToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveBmpToolStripMenuItem.Click
 
         Dim savefile1 As New SaveFileDialog
 
@@ -363,7 +363,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub WebsiteToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub WebsiteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WebsiteToolStripMenuItem.Click
 
         Dim website As String = "www.fractal-author.example"
 

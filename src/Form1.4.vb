@@ -25,7 +25,7 @@ Partial Public Class Form1
     ''' result does not depend on which panel was shown before. A new group box must be added to
     ''' every handler.
     ''' </summary>
-    Private Sub FindSequenceToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub FindSequenceToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FindSequenceToolStripMenuItem.Click
         Preview.Show()
         Preview.GroupBox3.Visible = False
         Preview.GroupBox3.Location = New Point(2383, 181)
@@ -54,7 +54,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub EscapeTimeOrbitVectorToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub EscapeTimeOrbitVectorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EscapeTimeOrbitVectorToolStripMenuItem.Click
 
         Preview.Show()
         Preview.GroupBox3.Visible = False
@@ -81,13 +81,13 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ManualToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ManualToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ManualToolStripMenuItem.Click
         ' The manual opens from the program folder with the shell's PDF handler. Process.Start
         ' throws if the file is missing or no handler is registered.
         Process.Start(IO.Path.Combine(My.Application.Info.DirectoryPath, "fractal.pdf"))
     End Sub
 
-    Private Sub Button7_Click(sender As Object, e As EventArgs)
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
 
         Dim xmin211 As Double = CDbl(Txtxmin1.Text)
         Dim xmax211 As Double = CDbl(txtxmax1.Text)
@@ -107,7 +107,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button8_Click(sender As Object, e As EventArgs)
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
 
 
         Dim xmin211 As Double = CDbl(Txtxmin1.Text)
@@ -122,7 +122,7 @@ Partial Public Class Form1
         Button1.PerformClick()
 
     End Sub
-    Private Sub KernelOperatorsToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub KernelOperatorsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KernelOperatorsToolStripMenuItem.Click
 
         Preview.Show()
         Preview.GroupBox3.Visible = False
@@ -146,7 +146,7 @@ Partial Public Class Form1
         Preview.BringToFront()
     End Sub
 
-    Private Sub HSLToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub HSLToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HSLToolStripMenuItem.Click
 
         Preview.Show()
         Preview.GroupBox3.Visible = False
@@ -170,7 +170,7 @@ Partial Public Class Form1
         Preview.BringToFront()
     End Sub
 
-    Private Sub MusicalSequenceToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub MusicalSequenceToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MusicalSequenceToolStripMenuItem.Click
 
         Preview.Show()
         Preview.GroupBox3.Visible = False

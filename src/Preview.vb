@@ -213,4 +213,26 @@ Partial Public Class Preview
     ''' </summary>
     Public startagain As Integer
 
+    ''' <summary>
+    ''' Colours the grid mFractal with the RGB panel's sliders into newimage and shows it in Form1.
+    ''' Each value is scaled from lovalue..lovalue + lohidif to 0..255, multiplied by its contrast / 10
+    ''' and shifted by its brightness, then clamped to 0..255.
+    ''' </summary>
+    Public Sub draw1()
+        drawwidth = Form1.drawwidth : DrawHeight = drawwidth
+        ' A grid of one value has no range; it is drawn at the bottom of the scale.
+        Dim range As Double = lohidif : If range = 0 Then range = 1
+        newimage = New Bitmap(drawwidth, DrawHeight)
+        For y = 0 To DrawHeight - 1
+            For x = 0 To drawwidth - 1
+                i = (mFractal(x, y) - lovalue) / range * 255
+                rred = Math.Max(0, Math.Min(255, i * TrackBar1.Value / 10 + TrackBar33.Value))
+                ggreen = Math.Max(0, Math.Min(255, i * TrackBar3.Value / 10 + TrackBar4.Value))
+                bblue = Math.Max(0, Math.Min(255, i * TrackBar8.Value / 10 + TrackBar6.Value))
+                newimage.SetPixel(x, y, Color.FromArgb(CInt(rred), CInt(ggreen), CInt(bblue)))
+            Next
+        Next
+        Form1.PictureBox1.Image = newimage
+    End Sub
+
 End Class
