@@ -10,5 +10,6 @@ if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null; then
 fi
 dotnet build tests/fractal1.Tests.vbproj -nologo -v q
 export PATH="$PWD/stubs:$PATH" MONO_IOMAP=all
+export FRACTAL1_MIDI_IN="$PWD/tests/bin/midi-in.txt" FRACTAL1_MIDI_OUT="$PWD/tests/bin/midi-out.txt"
 cd tests/bin/Debug
 xvfb-run -a -s "-screen 0 1600x1000x24" mono fractal1.Tests.exe

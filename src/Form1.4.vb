@@ -53,6 +53,10 @@ Partial Public Class Form1
     Private Sub FractalSequencerToolStripMenuItem_Click(sender As Object, e As EventArgs)
     End Sub
 
+    Private Sub SettingsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SettingsToolStripMenuItem.Click
+        frmMain.Show()
+    End Sub
+
 
     Private Sub EscapeTimeOrbitVectorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EscapeTimeOrbitVectorToolStripMenuItem.Click
 
