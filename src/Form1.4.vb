@@ -50,7 +50,8 @@ Partial Public Class Form1
         Preview.BringToFront()
     End Sub
 
-    Private Sub FractalSequencerToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub FractalSequencerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FractalSequencerToolStripMenuItem.Click
+        Fractalseq.Show()
     End Sub
 
     Private Sub SettingsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SettingsToolStripMenuItem.Click

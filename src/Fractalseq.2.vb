@@ -5,7 +5,7 @@ Partial Public Class Fractalseq
     ''' Fills the scale list once, when the form loads. Items.Add appends without checking for
     ''' duplicates, so running this again on the same form would list every scale twice.
     ''' </summary>
-    Private Sub Fractalseq_Load(sender As Object, e As EventArgs)
+    Private Sub Fractalseq_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Each scale's position here is its index in the list. SelectedIndex 0 is "Major" and 38
         ' is the last entry, 39 entries in all. Inserting or reordering entries shifts the index
         ' of every scale after that point.
@@ -25,9 +25,9 @@ Partial Public Class Fractalseq
         ComboBox2.Items.Add("Jewish")
         ComboBox2.Items.Add("Major Phrygrian")
         ComboBox2.Items.Add("Major Locrian")
-        ComboBox2.Items.Add("Lyndian Minor")
+        ComboBox2.Items.Add("Lydian Minor")
         ComboBox2.Items.Add("Persian")
-        ComboBox2.Items.Add("Mohemmadan")
+        ComboBox2.Items.Add("Mohammedan")
         ComboBox2.Items.Add("Algerian")
         ComboBox2.Items.Add("Gypsey")
         ComboBox2.Items.Add("Javenese")
@@ -49,7 +49,7 @@ Partial Public Class Fractalseq
         ComboBox2.Items.Add("Hungarian Minor")
         ' The text is stored exactly as written, so any comparison against the selected item's
         ' text must use this same spelling and casing.
-        ComboBox2.Items.Add("HUngarian Major")
+        ComboBox2.Items.Add("Hungarian Major")
 
 
     End Sub

@@ -405,7 +405,7 @@ Partial Public Class Fractalseq
             CheckBox71.Checked = True
         End If
         ' Offsets 0, 4, 5, 9 and 11. Unlike most blocks, offset 2 (CheckBox62) is left unchecked.
-        If ComboBox2.Text = "Hirojoshi" Then
+        If ComboBox2.Text = "Hirajoshi" Then
             CheckBox60.Checked = True
             CheckBox61.Checked = False
             CheckBox62.Checked = False
@@ -537,7 +537,7 @@ Partial Public Class Fractalseq
             CheckBox70.Checked = False
             CheckBox71.Checked = True
         End If
-        If ComboBox2.Text = "Neoploitan Major" Then
+        If ComboBox2.Text = "Neopolitan Major" Then
             CheckBox60.Checked = True
             CheckBox61.Checked = True
             CheckBox62.Checked = False

@@ -130,6 +130,7 @@ Partial Public Class Fractalseq
     Private Sub CheckBox3_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox3.CheckedChanged
         If CheckBox3.Checked = True Then
             m = 0
+            ReDim seqtime(33)
             ' Only differences from this start value are used, so only the elapsed time matters.
             millisecond11 = ((DateTime.Now - New DateTime(1970, 1, 1)).TotalMilliseconds)
         End If
@@ -207,7 +208,7 @@ Partial Public Class Fractalseq
                 For val1 = 0 To 127
 
                     ' Status 8 is MIDI note-off. The loop covers 0 to 127, the MIDI note range.
-                    MidiInOut.MidiSendShort(8 & Hex(frmMain.TrackBar3.Value) & val1 & 0)
+                    MidiInOut.MidiSendShort(8 & Hex(frmMain.TrackBar3.Value) & Hex(val1) & 0)
 
                 Next
                 MessageBox.Show("16 Note Sequence Recorded", "Done",
