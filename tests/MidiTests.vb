@@ -4,21 +4,9 @@
 ''' </summary>
 Public Class MidiTests
 
-    Private ReadOnly InFile As String = Environment.GetEnvironmentVariable("FRACTAL1_MIDI_IN")
-    Private ReadOnly OutFile As String = Environment.GetEnvironmentVariable("FRACTAL1_MIDI_OUT")
-
     Private Function Midi() As frmMain
         If Not Forms.frmMain.Visible Then Forms.frmMain.Show() : Pump(100)
         Return Forms.frmMain
-    End Function
-
-    ' Opens the ports on empty files.
-    Private Function Opened() As frmMain
-        Dim m = Midi()
-        m.cmdCloseMidi.PerformClick()
-        File.WriteAllText(InFile, "") : File.WriteAllText(OutFile, "")
-        m.cmdOpenMidi.PerformClick()
-        Return m
     End Function
 
     Private Function Sent() As String()
@@ -38,7 +26,7 @@ Public Class MidiTests
     End Sub
 
     Public Sub OpenAndCloseLogTheirPorts()
-        Dim m = Opened()
+        Dim m = OpenedMidi()
         Check(m.TxtMidi.Text.Contains("MIDI IN Open") AndAlso m.TxtMidi.Text.Contains("MIDI OUT Open"), "open lines in " & m.TxtMidi.Text)
         Check(MidiOpenIn AndAlso MidiOpenOut AndAlso Not m.InCombo.Enabled, "ports open, devices locked")
         m.cmdCloseMidi.PerformClick()
@@ -47,7 +35,7 @@ Public Class MidiTests
     End Sub
 
     Public Sub KeyButtonsSendNoteOnAndOff()
-        Dim m = Opened()
+        Dim m = OpenedMidi()
         m.TrackBar3.Value = 2 : m.TrackBar1.Value = 100 : m.TextBox1.Text = "60"
         Raise(m.Button10, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
         Raise(m.Button10, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
@@ -58,7 +46,7 @@ Public Class MidiTests
     End Sub
 
     Public Sub PCKeysPlayWhileButton25HasFocus()
-        Dim m = Opened()
+        Dim m = OpenedMidi()
         Raise(m.Button25, "OnKeyDown", New KeyEventArgs(Keys.Z))
         Raise(m.Button25, "OnKeyUp", New KeyEventArgs(Keys.Z))
         Raise(m.Button25, "OnKeyDown", New KeyEventArgs(Keys.M))
@@ -68,7 +56,7 @@ Public Class MidiTests
     End Sub
 
     Public Sub MonitorShowsControllersAndProgramsAndPassesThemOn()
-        Dim m = Opened()
+        Dim m = OpenedMidi()
         m.Check5.Checked = True
         Receive("B0 07 64", "B3 01 10", "C1 00", "90 3C 40")
         m.Check5.Checked = False
@@ -81,7 +69,7 @@ Public Class MidiTests
     End Sub
 
     Public Sub SysexIsListedAndPassedOn()
-        Dim m = Opened()
+        Dim m = OpenedMidi()
         m.Check4.Checked = True : m.Check2.Checked = True
         Receive("F0 7E 7F 09 01 F7")
         m.Check4.Checked = False
@@ -100,7 +88,7 @@ Public Class MidiTests
     End Sub
 
     Public Sub ClosingTheWindowClosesThePorts()
-        Dim m = Opened()
+        Dim m = OpenedMidi()
         m.Close()
         Check(Not MidiOpenIn AndAlso Not MidiOpenOut, "ports closed")
     End Sub

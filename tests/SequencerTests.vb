@@ -1,8 +1,6 @@
 ''' <summary>Fractalseq's jobs S1-S4, frmMain's 16-note recording (M6) and Form1's CheckBox100 (F13).</summary>
 Public Class SequencerTests
 
-    Private ReadOnly InFile As String = Environment.GetEnvironmentVariable("FRACTAL1_MIDI_IN")
-    Private ReadOnly OutFile As String = Environment.GetEnvironmentVariable("FRACTAL1_MIDI_OUT")
     Private ReadOnly s As Fractalseq
 
     Public Sub New()
@@ -21,16 +19,6 @@ Public Class SequencerTests
 
     Private Function Notes() As Integer()
         Return Enumerable.Range(100, 16).Select(Function(n) CInt(Box(n).Text)).ToArray()
-    End Function
-
-    ' Opens frmMain's MIDI ports on empty files.
-    Private Function Opened() As frmMain
-        Dim m = Forms.frmMain
-        If Not m.Visible Then m.Show() : Pump(100)
-        m.cmdCloseMidi.PerformClick()
-        File.WriteAllText(InFile, "") : File.WriteAllText(OutFile, "")
-        m.cmdOpenMidi.PerformClick()
-        Return m
     End Function
 
     Public Sub ChoosingAScaleSetsItsBoxes()
@@ -58,7 +46,7 @@ Public Class SequencerTests
     End Sub
 
     Public Sub TapsPlayTheNotesAndFillDurationsAndGaps()
-        Opened()
+        OpenedMidi()
         For k = 100 To 115 : Box(k).Text = CStr(60 + k - 100) : Next
         s.CheckBox3.Checked = True
         For press = 1 To 33
@@ -118,7 +106,7 @@ Public Class SequencerTests
     End Sub
 
     Public Sub PlayWritesTheStepsInOrderAndEnds()
-        Opened()
+        OpenedMidi()
         For k = 0 To 15
             Box(100 + k).Text = CStr(60 + k) : Box(120 + k).Text = "0.03" : Box(140 + k).Text = "0.01"
         Next
@@ -133,7 +121,7 @@ Public Class SequencerTests
     End Sub
 
     Public Sub StopSilencesTheSoundingNote()
-        Opened()
+        OpenedMidi()
         Box(100).Text = "64" : Box(120).Text = "5"
         s.Button1.PerformClick()
         Pump(100)
@@ -160,7 +148,7 @@ Public Class SequencerTests
     End Sub
 
     Public Sub FrmMainRecordsSixteenNotesIntoTheSequencer()
-        Dim m = Opened()
+        Dim m = OpenedMidi()
         m.CheckBox2.Checked = True
         For k = 0 To 15
             Dim key = {m.Button10, m.Button11, m.Button12}(k Mod 3)
@@ -173,7 +161,7 @@ Public Class SequencerTests
     End Sub
 
     Public Sub CloseMenuClosesThePortsAndTheProgram()
-        Opened()
+        OpenedMidi()
         Dim f = Forms.Form1
         f.CloseToolStripMenuItem1.PerformClick()
         Check(Not MidiOpenIn AndAlso Not MidiOpenOut, "ports closed")

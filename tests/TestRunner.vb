@@ -9,6 +9,8 @@ Imports System.Reflection
 Module TestRunner
 
     Public FileAnswer As String
+    Public ReadOnly InFile As String = Environment.GetEnvironmentVariable("FRACTAL1_MIDI_IN")
+    Public ReadOnly OutFile As String = Environment.GetEnvironmentVariable("FRACTAL1_MIDI_OUT")
     Public Messages As New List(Of String)
     Private WithEvents Answerer As New Timer With {.Interval = 100}
 
@@ -76,6 +78,16 @@ Module TestRunner
     Public Sub Raise(target As Control, method As String, args As EventArgs)
         target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
     End Sub
+
+    ''' <summary>Shows frmMain and opens its MIDI ports on empty MIDI In and Out files.</summary>
+    Public Function OpenedMidi() As frmMain
+        Dim m = Forms.frmMain
+        If Not m.Visible Then m.Show() : Pump(100)
+        m.cmdCloseMidi.PerformClick()
+        File.WriteAllText(InFile, "") : File.WriteAllText(OutFile, "")
+        m.cmdOpenMidi.PerformClick()
+        Return m
+    End Function
 
     Public Sub Check(condition As Boolean, what As String)
         If Not condition Then Throw New Exception("expected " & what)
