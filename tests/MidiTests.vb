@@ -5,7 +5,7 @@
 Public Class MidiTests
 
     Private Function Midi() As frmMain
-        If Not Forms.frmMain.Visible Then Forms.frmMain.Show() : Pump(100)
+        If Not Forms.frmMain.Visible Then Forms.Form1.SettingsToolStripMenuItem.PerformClick() : Pump(100)
         Return Forms.frmMain
     End Function
 
@@ -20,6 +20,7 @@ Public Class MidiTests
 
     Public Sub LoadListsTheDevices()
         Dim m = Midi()
+        Check(m.Visible, "Midi > Settings shows frmMain")
         Same("Stand-in MIDI In (file)", m.InCombo.Items(0), "MIDI In device")
         Same("Stand-in MIDI Out (file)", m.OutCombo.Items(0), "MIDI Out device")
         Same(0, m.InCombo.SelectedIndex, "chosen In") : Same(0, m.OutCombo.SelectedIndex, "chosen Out")
