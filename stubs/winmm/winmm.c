@@ -145,6 +145,14 @@ int32_t midiOutGetErrorTextA(int32_t error, char *text, int32_t size) { return e
 
 /* ---- MIDI Out ---- */
 
+/* Marks a header prepared or not, for the device whose handle is expected. */
+static int32_t set_prepared(int32_t handle, int32_t expected, MIDIHDR *header, int prepared)
+{
+    if (handle != expected) return MMSYSERR_INVALHANDLE;
+    header->dwFlags = prepared ? header->dwFlags | MHDR_PREPARED : header->dwFlags & ~MHDR_PREPARED;
+    return 0;
+}
+
 static int out_open;
 static pthread_mutex_t out_lock = PTHREAD_MUTEX_INITIALIZER;
 
@@ -183,21 +191,8 @@ int32_t midiOutShortMsg(int32_t handle, int32_t message)
     return 0;
 }
 
-int32_t midiOutPrepareHeader(int32_t handle, MIDIHDR *header, int32_t size)
-{
-    (void)size;
-    if (handle != OUT_HANDLE) return MMSYSERR_INVALHANDLE;
-    header->dwFlags |= MHDR_PREPARED;
-    return 0;
-}
-
-int32_t midiOutUnprepareHeader(int32_t handle, MIDIHDR *header, int32_t size)
-{
-    (void)size;
-    if (handle != OUT_HANDLE) return MMSYSERR_INVALHANDLE;
-    header->dwFlags &= ~MHDR_PREPARED;
-    return 0;
-}
+int32_t midiOutPrepareHeader(int32_t handle, MIDIHDR *header, int32_t size) { (void)size; return set_prepared(handle, OUT_HANDLE, header, 1); }
+int32_t midiOutUnprepareHeader(int32_t handle, MIDIHDR *header, int32_t size) { (void)size; return set_prepared(handle, OUT_HANDLE, header, 0); }
 
 int32_t midiOutLongMsg(int32_t handle, MIDIHDR *header, int32_t size)
 {
@@ -331,21 +326,8 @@ int32_t midiInClose(int32_t handle)
     return 0;
 }
 
-int32_t midiInPrepareHeader(int32_t handle, MIDIHDR *header, int32_t size)
-{
-    (void)size;
-    if (handle != IN_HANDLE) return MMSYSERR_INVALHANDLE;
-    header->dwFlags |= MHDR_PREPARED;
-    return 0;
-}
-
-int32_t midiInUnprepareHeader(int32_t handle, MIDIHDR *header, int32_t size)
-{
-    (void)size;
-    if (handle != IN_HANDLE) return MMSYSERR_INVALHANDLE;
-    header->dwFlags &= ~MHDR_PREPARED;
-    return 0;
-}
+int32_t midiInPrepareHeader(int32_t handle, MIDIHDR *header, int32_t size) { (void)size; return set_prepared(handle, IN_HANDLE, header, 1); }
+int32_t midiInUnprepareHeader(int32_t handle, MIDIHDR *header, int32_t size) { (void)size; return set_prepared(handle, IN_HANDLE, header, 0); }
 
 int32_t midiInAddBuffer(int32_t handle, MIDIHDR *header, int32_t size)
 {
