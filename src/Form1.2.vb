@@ -39,8 +39,7 @@ Partial Public Class Form1
         ReDim mFractal(TrackBar1.Value, TrackBar1.Value) : drawflag = False
         ReDim rr(TrackBar1.Value, TrackBar1.Value)
         iterationlimit = TrackBar4.Value
-        ' These are read before the swap below rewrites TextBox3 and TextBox4, so this render uses
-        ' the previous constants.
+        ' The swap below rewrites TextBox3 and TextBox4 and reads them again.
         ja = TextBox3.Text
         jb = TextBox4.Text
         jy = TextBox2.Text
@@ -51,6 +50,7 @@ Partial Public Class Form1
             txtymin1.Text = -1.5
             TextBox3.Text = TextBox1.Text
             TextBox4.Text = TextBox2.Text
+            ja = TextBox3.Text : jb = TextBox4.Text
             ' Switching to "New" stops the next click from swapping again.
             ComboBox1.Text = "New"
         End If
@@ -107,9 +107,8 @@ Partial Public Class Form1
             For x = 0 To drawwidth - 1
                 count = Calculate(plotreal, plotimag, 0, 0, 0)
                 If CheckBox6.Checked And CheckBox40.Checked Then
-                    ' pseudo is declared outside the loops. When r0 <= 1 or count <= 1, it keeps
-                    ' the previous pixel's value.
-                    sumav /= numiterations : sumav2 /= (numiterations - 1) : If r0 > 1 And count > 1 Then pseudo = (1 / Math.Log(2.0)) * Math.Log(Math.Log(bailout) / Math.Log(r0))
+                    ' When r0 <= 1 or count <= 1, pseudo is 0 and count is the last average.
+                    sumav /= numiterations : sumav2 /= (numiterations - 1) : If r0 > 1 And count > 1 Then pseudo = (1 / Math.Log(2.0)) * Math.Log(Math.Log(bailout) / Math.Log(r0)) Else pseudo = 0
                     count = sumav2 + (pseudo + 1) * (sumav - sumav2) : sumav = 0
                 End If
                 ' Continuous count is count + 1 + log2(log bailout / log r0). When r0 equals
@@ -148,8 +147,10 @@ Partial Public Class Form1
     ''' the iteration limit. A first call with counter 0 sets up the start point.
     ''' </summary>
     Function Calculate(ByVal OrigX As Double, ByVal OrigY As Double, ByVal CurX As Double, ByVal CurY As Double, ByVal counter As Double) As Double
-        Dim r1 As Double, r2 As Double, t1 As Double, t2 As Double, oX As Double, oY As Double
-        If counter = 0 Then oX = OrigX And oY = OrigY
+        Dim r1 As Double, r2 As Double, t1 As Double, t2 As Double
+        ' The starting point is kept through the recursive calls.
+        Static oX As Double, oY As Double
+        If counter = 0 Then oX = OrigX : oY = OrigY
 
         ' Only on the first step with CheckBox3 is the pixel remapped. RadioButton1 makes the
         ' pixel z0 with constant (ja, jb). RadioButton2 uses z0 = (x, jy) and c = (y, jb).
@@ -270,7 +271,7 @@ Partial Public Class Form1
         If e.Button = Windows.Forms.MouseButtons.Left And CheckBox5.Checked Then
             Rct.X = 0 : Rct.Y = 0 : Rct.Height = drawwidth / 2 : Rct.Width = drawwidth / 2 : PictureBox1.Refresh()
         End If
-        If e.Button = Windows.Forms.MouseButtons.Left And CheckBox4.Checked = False Then
+        If e.Button = Windows.Forms.MouseButtons.Left And CheckBox4.Checked = False And CheckBox5.Checked = False Then
             ' A zero-size rectangle keeps the red outline from showing.
             Rct.X = 1 : Rct.Y = 1 : Rct.Height = 0 : Rct.Width = 0 : PictureBox1.Refresh()
         End If

@@ -118,7 +118,7 @@ Partial Public Class Form1
             txtymax1.Text = CStr(oldmaxy1 - addcalc)
             txtymin1.Text = CStr(oldminy1 + addcalc)
 
-            Label18.Text = "No. Zoom Frames = " & CStr(zoomsequences - 1)
+            Label18.Text = "No. Zoom Frames = 1"
 
             Label16.Text = "Magnification = X " & CStr(Math.Round(300 / (CDbl(txtxmax1.Text) - CDbl(Txtxmin1.Text))) / 100)
             Button1.PerformClick()
@@ -126,7 +126,8 @@ Partial Public Class Form1
 
         End If
 
-        If CInt(TextBox7.Text) > 1 Then
+        ' zoomsequences is still 0 when no sequence loop ran.
+        If CInt(TextBox7.Text) > 1 And zoomsequences > 0 Then
 
             MessageBox.Show("Zoom Frame Sequence Complete", "Done", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
 
@@ -300,7 +301,8 @@ Partial Public Class Form1
 
         If openfile1.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-            newimage = Image.FromFile(openfile1.FileName)
+            ' A copy, so that the file is released at once.
+            Using loaded As Image = Image.FromFile(openfile1.FileName) : newimage = New Bitmap(loaded) : End Using
 
             PictureBox1.Image = newimage
 
@@ -308,7 +310,8 @@ Partial Public Class Form1
         End If
 
         ' ReDim gives each dimension TrackBar1.Value + 1 slots, and the loops fill only 0 to
-        ' drawwidth - 1. If the dialog is cancelled, the image already held is read.
+        ' drawwidth - 1. If the dialog is cancelled, the image already held is read, if any.
+        If newimage Is Nothing Then Exit Sub
         ReDim mFractal(TrackBar1.Value, TrackBar1.Value)
 
         drawwidth = TrackBar1.Value
@@ -321,12 +324,12 @@ Partial Public Class Form1
         lovalue = 255
         hivalue = 0
 
-        ' The loaded image must be at least drawwidth pixels in each direction, or reading a pixel
-        ' throws.
+        ' Pixels beyond a smaller image stay 0.
         For y = 0 To drawwidth - 1
 
             For x = 0 To drawwidth - 1
 
+                If x >= newimage.Width Or y >= newimage.Height Then Continue For
                 Dim c1 As Color = newimage.GetPixel(x, y)
                 red = c1.R
                 blue = c1.B

@@ -195,8 +195,8 @@ Partial Public Class Fractalseq
                 nn = TextBox115.Text
             End If
             ' Builds a MIDI note-on message: status 9, followed by the TrackBar3 value as channel,
-            ' then the note, then the TrackBar1 value as velocity.
-            Dim result11 As String = "9" + Hex(frmMain.TrackBar3.Value) + Hex(nn) + Hex(v)
+            ' then the note in two hex digits, then the TrackBar1 value as velocity.
+            Dim result11 As String = "9" + Hex(frmMain.TrackBar3.Value) + Hex(nn).PadLeft(2, "0"c) + Hex(v)
             MidiInOut.MidiSendShort(result11)
 
             m = m + 1
@@ -208,7 +208,7 @@ Partial Public Class Fractalseq
                 For val1 = 0 To 127
 
                     ' Status 8 is MIDI note-off. The loop covers 0 to 127, the MIDI note range.
-                    MidiInOut.MidiSendShort(8 & Hex(frmMain.TrackBar3.Value) & Hex(val1) & 0)
+                    MidiInOut.MidiSendShort(8 & Hex(frmMain.TrackBar3.Value) & Hex(val1).PadLeft(2, "0"c) & 0)
 
                 Next
                 MessageBox.Show("16 Note Sequence Recorded", "Done",

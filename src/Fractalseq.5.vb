@@ -77,9 +77,9 @@ Partial Public Class Fractalseq
             End If
 
 
-            ' Status "9" is note-on, then channel and note in hex, then velocity 0. Channel 0 with
-            ' note 60 gives "903C0".
-            mshstr = "9" + Hex(frmMain.TrackBar3.Value) + Hex(nn) + Hex(0)
+            ' Status "9" is note-on, then channel and note (two digits) in hex, then velocity 0.
+            ' Channel 0 with note 60 gives "903C0".
+            mshstr = "9" + Hex(frmMain.TrackBar3.Value) + Hex(nn).PadLeft(2, "0"c) + Hex(0)
             MidiSendShort(mshstr)
 
             ' Each release here advances m by one step.

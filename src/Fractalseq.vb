@@ -125,7 +125,7 @@ Partial Public Class Fractalseq
     ' Sends note-on (velocity from frmMain) or note-off (velocity 0) for step looop \ 2.
     Private Sub SendStep(velocity As Integer)
         nn = GroupBox6.Controls("TextBox" & (100 + looop \ 2)).Text
-        mshstr = "9" & Hex(frmMain.TrackBar3.Value) & Hex(nn) & Hex(velocity)
+        mshstr = "9" & Hex(frmMain.TrackBar3.Value) & Hex(nn).PadLeft(2, "0"c) & Hex(velocity)
         MidiSendShort(mshstr)
     End Sub
 

@@ -651,11 +651,14 @@ pass:
         MidiSendShort(mshstr)
 
     End Sub
+    ' Keys now held down: a held key's auto-repeat plays and records its note only once.
+    Private heldKeys As New HashSet(Of Keys)
     ' KEY DOWN HANDLER
     Private Sub Button25_KeyDown(sender As Object, e As KeyEventArgs) Handles Button25.KeyDown
         ' These keys arrive only while Button25 has focus. The offsets from TextBox1 are Z 0, S 1,
         ' X 2, D 3, C 4, V 5, G 6, B 7, H 8, N 9, J 10, M 11.
         Dim MidiNote As String
+        If Not heldKeys.Add(e.KeyCode) Then Exit Sub
         'Z = 90
         If e.KeyCode = Keys.Z Then
             nn = CInt(TextBox1.Text)
@@ -746,6 +749,7 @@ pass:
     Private Sub Button25_Keyup(sender As Object, e As KeyEventArgs) Handles Button25.KeyUp
         Dim MidiNote As String
         Dim x As Integer
+        heldKeys.Remove(e.KeyCode)
         'Z = 90
         If e.KeyCode = Keys.Z Then
             x = CInt(TextBox1.Text)

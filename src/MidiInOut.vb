@@ -44,6 +44,7 @@ Module MidiInOut
     Public Const MHDR_PREPARED = &H2
     Public Const MHDR_VALID = &H7
     Public Const MMSYSERR_NOERROR = 0
+    Public Const MIDIERR_STILLPLAYING = 65
     Public Const CALLBACK_FUNCTION = &H30000
     Public Const MAXPNAMELEN As Short = 32
     Public Const MAXMSG As Short = 30000 ' Max midi input buffer count
@@ -280,9 +281,9 @@ EndSet:
         ' not all of the data may not be that specified in the pool
         ' size (syxsize) use the last count instead
         Length = MyHdr.dwBytesRecorded
-        ' Copies into the slot for the expected HdrCount, not for dwUser. SyxData there must
-        ' already hold at least dwBytesRecorded bytes.
-        Marshal.Copy(MyHdr.lpData, mHdrData(HdrCount).SyxData, 0, Length)
+        ' Copies into the slot of the returned header, dwUser. SyxData there must already hold
+        ' at least dwBytesRecorded bytes.
+        Marshal.Copy(MyHdr.lpData, mHdrData(MyHdr.dwUser).SyxData, 0, Length)
 
         Return MyHdr.dwUser
 
@@ -355,7 +356,7 @@ EndSet:
                     InVector(InCount).SyxLength = mHdrs(HdrCount).hdr.dwBytesRecorded
                     ' SyxString stores it all in a vector of length m? should be enough?
 
-                    For i = 0 To mHdrs(HdrCount).hdr.dwBytesRecorded
+                    For i = 0 To mHdrs(HdrCount).hdr.dwBytesRecorded - 1
                         SyxString(SyxCount + i) = mHdrData(HdrCount).SyxData(i)
                     Next
                     SyxCount = SyxCount + mHdrs(HdrCount).hdr.dwBytesRecorded
@@ -477,10 +478,15 @@ EndSet:
 
         result = midiOutPrepareHeader(hMidiOut, Header, Hdrsize)
 
-        ' The message is sent only if prepare succeeded. Unprepare and free run either way.
+        ' The message is sent only if prepare succeeded, and a failure of either is reported.
+        ' Unprepare and free run either way, once the driver has finished with the buffer.
         If result = 0 Then result = midiOutLongMsg(hMidiOut, Header, Hdrsize)
+        If result Then MidiErrOut("Long Message", result)
 
-        result = midiOutUnprepareHeader(hMidiOut, Header, Hdrsize)
+        Do
+            result = midiOutUnprepareHeader(hMidiOut, Header, Hdrsize)
+            If result = MIDIERR_STILLPLAYING Then Sleep(1)
+        Loop While result = MIDIERR_STILLPLAYING
         GlobalFree(Header.lpData)
 
     End Sub

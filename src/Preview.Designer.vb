@@ -486,7 +486,7 @@ Partial Class Preview
         'TrackBar11
         '
         Me.TrackBar11.Location = New System.Drawing.Point(23, 65)
-        Me.TrackBar11.Maximum = 358
+        Me.TrackBar11.Maximum = 359
         Me.TrackBar11.Name = "TrackBar11"
         Me.TrackBar11.Size = New System.Drawing.Size(148, 45)
         Me.TrackBar11.TabIndex = 145

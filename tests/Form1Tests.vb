@@ -37,6 +37,15 @@ Public Class Form1Tests
         ' The Julia set of c = 0 is the unit disc: x = 0.75 is inside, x = 1.3 is not.
         Same(CDbl(f.TrackBar4.Value), mFractal(192, 128), "inside the unit disc")
         Check(mFractal(240, 128) < 10, "outside the unit disc escapes")
+        Same(0.75, Math.Round(rr(192, 128), 6), "distance of the orbit's end from its start")
+        ' Swap Sets takes the centre as it is at Render, also when it changed after the choice.
+        f.TextBox1.Text = "-1" : f.TextBox2.Text = "0"
+        f.ComboBox1.SelectedItem = "Swap Sets"
+        f.TextBox1.Text = "0"
+        f.CheckBox3.Checked = True
+        Render(-1.5, 1.5, -1.5, 1.5)
+        f.CheckBox3.Checked = False
+        Check(mFractal(240, 128) < 10, "the set of the swapped point c = 0")
     End Sub
 
     Public Sub SmoothingGivesFractionalCounts()
@@ -147,6 +156,8 @@ Public Class Form1Tests
 
     Public Sub OpenImageGreysItAndSaveWritesIt()
         f.TrackBar1.Value = 256
+        newimage = Nothing
+        f.FileToolStripMenuItem.PerformClick()
         Dim source = TempFile("open.bmp")
         Using b As New Bitmap(256, 256)
             For x = 0 To 255
@@ -167,6 +178,11 @@ Public Class Form1Tests
         f.SaveBmpToolStripMenuItem.PerformClick()
         FileAnswer = Nothing
         Check(File.Exists(saved), "the saved image")
+        Using small As New Bitmap(100, 100) : small.Save(source, Imaging.ImageFormat.Bmp) : End Using
+        FileAnswer = source
+        f.FileToolStripMenuItem.PerformClick()
+        FileAnswer = Nothing
+        Same(0.0, mFractal(200, 200), "no grey beyond a smaller image")
     End Sub
 
     Public Sub Draw1AppliesContrastAndBrightnessClamped()

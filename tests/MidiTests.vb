@@ -49,10 +49,11 @@ Public Class MidiTests
     Public Sub PCKeysPlayWhileButton25HasFocus()
         Dim m = OpenedMidi()
         Raise(m.Button25, "OnKeyDown", New KeyEventArgs(Keys.Z))
+        Raise(m.Button25, "OnKeyDown", New KeyEventArgs(Keys.Z))
         Raise(m.Button25, "OnKeyUp", New KeyEventArgs(Keys.Z))
         Raise(m.Button25, "OnKeyDown", New KeyEventArgs(Keys.M))
         Raise(m.Button25, "OnKeyDown", New KeyEventArgs(Keys.Q))
-        Same("90 3C 50|90 3C 00|90 47 50", String.Join("|", Sent()), "notes sent")
+        Same("90 3C 50|90 3C 00|90 47 50", String.Join("|", Sent()), "notes sent, a held key's repeat not again")
         m.cmdCloseMidi.PerformClick()
     End Sub
 

@@ -48,6 +48,7 @@ Public Class SequencerTests
     Public Sub TapsPlayTheNotesAndFillDurationsAndGaps()
         OpenedMidi()
         For k = 100 To 115 : Box(k).Text = CStr(60 + k - 100) : Next
+        Box(100).Text = "5"
         s.CheckBox3.Checked = True
         For press = 1 To 33
             Dim args As New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)
@@ -60,9 +61,10 @@ Public Class SequencerTests
         Check(duration >= 0.05 AndAlso duration < 0.5, "a duration of about 60 ms, not " & duration)
         Check(gap >= 0.02 AndAlso gap < 0.5, "a gap of about 30 ms, not " & gap)
         Dim sent = File.ReadAllLines(OutFile)
-        Same("90 3C 50|90 3C 00|90 3D 50", String.Join("|", sent.Take(3)), "the first notes played")
+        Same("90 05 50|90 05 00|90 3D 50", String.Join("|", sent.Take(3)), "the first notes played, in two hex digits")
         Same("90 4B 50", sent(30), "the last note played")
         Same("80 7F 00", sent.Last(), "all notes off, in hex")
+        Check(sent.Contains("80 0A 00"), "note 10 off in two hex digits")
         Forms.frmMain.cmdCloseMidi.PerformClick()
     End Sub
 
