@@ -87,16 +87,16 @@ pass:
         Me.Left = CInt((Screen.PrimaryScreen.WorkingArea.Width - Me.Width) / 2)
         Me.Top = CInt((Screen.PrimaryScreen.WorkingArea.Height - Me.Height) / 2)
 
-        ' PlatformID.Win32NT is 2, so every NT-based Windows takes the first branch.
+        ' Every NT-based Windows takes the first branch.
         OsCode = CInt(Environment.OSVersion.Platform())
 
         ' Adjust array sizings and program name to reflect OS platform and capabilities
-        SYXSIZE = 138
+        SYXSIZE = SYXSIZE95
         ' These are the values used for any platform other than NT.
-        NUMHDRS = 199
+        NUMHDRS = NUMHDRS95
         ' Assume we are using XP or Vista if not WIn 95 or 98
 
-        If OsCode = 2 Then
+        If OsCode = PlatformID.Win32NT Then
             Me.Text = "Midi for XP/Vista"
             SYXSIZE = 512
             NUMHDRS = 2
@@ -107,8 +107,8 @@ pass:
             End If
         Else
             Me.Text = "Midi for Windows 95/98"
-            SYXSIZE = 138
-            NUMHDRS = 199
+            SYXSIZE = SYXSIZE95
+            NUMHDRS = NUMHDRS95
         End If
 
         ' ReDim with NUMHDRS gives NUMHDRS + 1 entries, 0 to NUMHDRS. With NUMHDRS = 99 that is
@@ -174,9 +174,9 @@ pass:
             LastCount = LastCount + 1
             ' The read index runs 0 to 30000 and then wraps to 0. InCount has to follow the same
             ' wrap, or the While never meets it and this loop does not end.
-            If LastCount = 30001 Then LastCount = 0
-            ' If an error message from Windows . display it
-            If InMsg(LastCount) = 964 Then
+            If LastCount = MAXMSG + 1 Then LastCount = 0
+            ' A sys-ex message shows only the count of headers that came back out of turn, if any
+            If InMsg(LastCount) = MM_MIM_LONGDATA Then
                 ' mssg only if errflag is > 0
                 If ErrFlag > 0 Then TxtMidi.Text = TxtMidi.Text & "Errflag: " & Str(ErrFlag) & vbCrLf
 
@@ -746,7 +746,7 @@ pass:
 
     End Sub
     'KEY UP HANDLER
-    Private Sub Button25_Keyup(sender As Object, e As KeyEventArgs) Handles Button25.KeyUp
+    Private Sub Button25_KeyUp(sender As Object, e As KeyEventArgs) Handles Button25.KeyUp
         Dim MidiNote As String
         Dim x As Integer
         heldKeys.Remove(e.KeyCode)

@@ -67,11 +67,11 @@ Module MidiInOut
     Public InCount As Integer ' index counter
     Public LastCount As Integer
     ''' <summary>
-    ''' Sized to match the wrap at 30001 in the callback.
+    ''' Sized to match the wrap past MAXMSG in the callback.
     ''' </summary>
-    Public InMsg(30000) As UInt32 ' input midi message
-    Public InParam1(30000) As Int32 ' input first parameter
-    Public InVector(30000) As SYXCOUNTERS
+    Public InMsg(MAXMSG) As UInt32 ' input midi message
+    Public InParam1(MAXMSG) As Int32 ' input first parameter
+    Public InVector(MAXMSG) As SYXCOUNTERS
     Public InSyx As Integer
     Public ErrFlag As Integer
     Public SyxCount As Integer ' nuynber of bytes of sys-ex data
@@ -233,19 +233,19 @@ EndSet:
 
         result = midiInPrepareHeader(hMidiIn, mHdrs(Num).hdr, hdrSize)
 
-        If result <> 0 Then
+        If result <> MMSYSERR_NOERROR Then
             Mystring = "Prepare header In"
             MidiErrIn(Mystring, result)
         Else
             result = midiInAddBuffer(hMidiIn, mHdrs(Num).hdr, hdrSize)
-            If result <> 0 Then
+            If result <> MMSYSERR_NOERROR Then
                 Mystring = "AddBuffer In"
                 MidiErrIn(Mystring, result)
             Else
                 ' Set only after the buffer is queued. The callback compares its header index
                 ' against this value.
                 mHdrData(Num).MyHdr = Num ' use in check back to see i.f. underlying buffer
-                result = 0 ' has not been changed
+                result = MMSYSERR_NOERROR ' has not been changed
             End If
         End If
 
@@ -313,7 +313,7 @@ EndSet:
                     InCount = InCount + 1
                     ' The arrays have 30001 slots (0 to 30000). Because the counter is bumped
                     ' before storing, the first message after OpenMidiPort lands in slot 1.
-                    If InCount = 30001 Then InCount = 0
+                    If InCount = MAXMSG + 1 Then InCount = 0
                     InMsg(InCount) = wMsg
                     InParam1(InCount) = dwParam1
                 End If
@@ -324,7 +324,7 @@ EndSet:
             Case MM_MIM_LONGDATA ' long message (sys-ex)
                 ' System-exclusive messages are logged even when TrackMidi is off.
                 InCount = InCount + 1
-                If InCount = 30001 Then InCount = 0
+                If InCount = MAXMSG + 1 Then InCount = 0
                 InMsg(InCount) = wMsg
                 ' check header that data is in is the correct one...
                 ' it normally is, so we track its moves
@@ -480,7 +480,7 @@ EndSet:
 
         ' The message is sent only if prepare succeeded, and a failure of either is reported.
         ' Unprepare and free run either way, once the driver has finished with the buffer.
-        If result = 0 Then result = midiOutLongMsg(hMidiOut, Header, Hdrsize)
+        If result = MMSYSERR_NOERROR Then result = midiOutLongMsg(hMidiOut, Header, Hdrsize)
         If result Then MidiErrOut("Long Message", result)
 
         Do
