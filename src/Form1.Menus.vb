@@ -94,18 +94,16 @@ Partial Public Class Form1
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
 
-        Dim xmin211 As Double = CDbl(Txtxmin1.Text)
-        Dim xmax211 As Double = CDbl(txtxmax1.Text)
         Dim ymin211 As Double = CDbl(txtymin1.Text)
         Dim ymax211 As Double = CDbl(txtymax1.Text)
         ' The step is a percentage of the x width, not the y height. Example: x from -2 to 1 with
         ' 10 in TextBox5 gives (1 - -2) * 10 / 100 = 0.3. CDbl throws on text that is not a
         ' number, and the view is then left unchanged.
-        Dim onetenth211 As Double = ((CDbl(txtxmax1.Text) - CDbl(Txtxmin1.Text)) * CDbl(TextBox5.Text)) / 100
+        Dim mvr As Double = ((CDbl(txtxmax1.Text) - CDbl(Txtxmin1.Text)) * CDbl(TextBox5.Text)) / 100
         ' Both y bounds move by the same step, so the view height stays the same and only its
         ' position changes. A negative percentage moves the view the other way.
-        txtymax1.Text = CStr(ymax211 + onetenth211)
-        txtymin1.Text = CStr(ymin211 + onetenth211)
+        txtymax1.Text = CStr(ymax211 + mvr)
+        txtymin1.Text = CStr(ymin211 + mvr)
         ' The redraw must come after both bounds are written, so that Button1 reads the shifted
         ' range.
         Button1.PerformClick()
@@ -115,15 +113,13 @@ Partial Public Class Form1
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
 
 
-        Dim xmin211 As Double = CDbl(Txtxmin1.Text)
-        Dim xmax211 As Double = CDbl(txtxmax1.Text)
         Dim ymin211 As Double = CDbl(txtymin1.Text)
         Dim ymax211 As Double = CDbl(txtymax1.Text)
         ' This is the same step as the upward move, but here it is subtracted. Example: a width of
         ' 3 at 10 percent lowers both y bounds by 0.3.
-        Dim onetenth211 As Double = ((CDbl(txtxmax1.Text) - CDbl(Txtxmin1.Text)) * CDbl(TextBox5.Text)) / 100
-        txtymax1.Text = CStr(ymax211 - onetenth211)
-        txtymin1.Text = CStr(ymin211 - onetenth211)
+        Dim mvr As Double = ((CDbl(txtxmax1.Text) - CDbl(Txtxmin1.Text)) * CDbl(TextBox5.Text)) / 100
+        txtymax1.Text = CStr(ymax211 - mvr)
+        txtymin1.Text = CStr(ymin211 - mvr)
         Button1.PerformClick()
 
     End Sub

@@ -242,7 +242,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub TrackBar2_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar9.Scroll
+    Private Sub TrackBar9_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar9.Scroll
         ' The label shows only the exponent. The value actually used is 6 less (see
         ' Button1_Click).
         Label9.Text = "Bailout = 10^" & TrackBar9.Value
@@ -357,7 +357,7 @@ Partial Public Class Form1
         If CheckBox40.Checked = True Then lovalue = 2.0E+20 : hivalue = -2.0E+20 : TIA.Visible = True
     End Sub
 
-    Private Sub TransferFunctionsToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TransferFunctionsToolStripMenuItem.Click
+    Private Sub TransferFunctionsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TransferFunctionsToolStripMenuItem.Click
         Preview.Show() : Preview.GroupBox3.Visible = False : Preview.GroupBox3.Location = New Point(2383, 181)
         Preview.GroupBox1.Visible = False : Preview.GroupBox1.Location = New Point(1383, 181)
         Preview.Groupbox2.Visible = False : Preview.Groupbox2.Location = New Point(4383, 280)

@@ -196,8 +196,7 @@ Partial Public Class Fractalseq
             End If
             ' Builds a MIDI note-on message: status 9, followed by the TrackBar3 value as channel,
             ' then the note in two hex digits, then the TrackBar1 value as velocity.
-            Dim result11 As String = "9" + Hex(frmMain.TrackBar3.Value) + Hex(nn).PadLeft(2, "0"c) + Hex(v)
-            MidiInOut.MidiSendShort(result11)
+            MidiInOut.MidiSendShort("9" + Hex(frmMain.TrackBar3.Value) + Hex(nn).PadLeft(2, "0"c) + Hex(v))
 
             m = m + 1
             ' 33 presses give 16 start/end pairs plus a final press that closes the last gap.

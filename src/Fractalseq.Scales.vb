@@ -7,7 +7,7 @@ Partial Public Class Fractalseq
     ''' recognized name rewrites all twelve boxes. A name that matches no block changes nothing and
     ''' leaves the previous state in place.
     ''' </summary>
-    Private Sub ComboBox2_SelectedIndexChanged_1(sender As Object, e As EventArgs) Handles ComboBox2.SelectedIndexChanged
+    Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox2.SelectedIndexChanged
         ' The literal must match the list item's text exactly, character for character. If the
         ' item is renamed and this text is not, the block stops running and no error is raised.
         ' With CheckBox60 as offset 0 and each later box one semitone higher, this block checks

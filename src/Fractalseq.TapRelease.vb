@@ -2,7 +2,7 @@ Partial Public Class Fractalseq
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub Button6_Mouseup(sender As Object, e As MouseEventArgs) Handles Button6.MouseUp
+    Private Sub Button6_MouseUp(sender As Object, e As MouseEventArgs) Handles Button6.MouseUp
         If CheckBox3.Checked = True Then
             ' Stores seconds elapsed since millisecond11, measured on the same local-clock basis
             ' since 1970; a 2500 ms gap is stored as "2.5". seqtime must already be sized past
