@@ -1,4 +1,7 @@
-''' <summary>Form1's jobs F1-F10, through its own handlers as the program joins them.</summary>
+''' <summary>
+''' Form1's render, zoom, pan, presets, pictures, TIA and Preview panels, through its own
+''' handlers as the program joins them.
+''' </summary>
 Public Class Form1Tests
 
     Private ReadOnly f As Form1

@@ -1,5 +1,5 @@
 ''' <summary>
-''' frmMain's jobs M1-M7 through its handlers and MidiInOut, with the winmm stand-in loaded: the
+''' frmMain through its handlers and MidiInOut, with the winmm stand-in loaded: the
 ''' stand-in reads MIDI In from FRACTAL1_MIDI_IN and writes MIDI Out to FRACTAL1_MIDI_OUT.
 ''' </summary>
 Public Class MidiTests

@@ -1,4 +1,7 @@
-''' <summary>Fractalseq's jobs S1-S4, frmMain's 16-note recording (M6) and Form1's CheckBox100 (F13).</summary>
+''' <summary>
+''' Fractalseq's scales, taps, notes, play, save and load, frmMain's 16-note recording and
+''' Form1's CheckBox100.
+''' </summary>
 Public Class SequencerTests
 
     Private ReadOnly s As Fractalseq
